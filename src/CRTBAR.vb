@@ -67,9 +67,11 @@ Partial Public Class CRTBAR
 	
 	Public Function CR_BotaoAtivo(ByVal pBotao As crEnumTBBotoes) As Boolean
         On Error Resume Next
+        Dim i As Short
+		If pBotao = crEnumTBBotoes.cr8OrdCodigo Or pBotao = crEnumTBBotoes.cr9OrdNome Then i = CShort(pBotao) + 1 Else i = CShort(pBotao)
         CR_BotaoAtivo = False
-		If Toolbar1.Buttons.Item(pBotao).Visible = True Then
-			If Toolbar1.Buttons.Item(pBotao).Enabled = True Then
+		If Toolbar1.Buttons.Item(i).Visible = True Then
+			If Toolbar1.Buttons.Item(i).Enabled = True Then
                 CR_BotaoAtivo = True
 			End If
 		End If
@@ -78,17 +80,19 @@ Partial Public Class CRTBAR
 	'simula a mudança de status da barra de acordo com o menu
     Public Sub CR_SetBotao(ByVal pBotao As crEnumTBBotoes, ByRef pStatus As crEnumTBBotaoStatus)
         On Error Resume Next
+        Dim i As Short
+        If pBotao = crEnumTBBotoes.cr8OrdCodigo Or pBotao = crEnumTBBotoes.cr9OrdNome Then i = CShort(pBotao) + 1 Else i = CShort(pBotao)
         Select Case pStatus
             Case crEnumTBBotaoStatus.cr0BotaoInvisivel
-                Toolbar1.Buttons.Item(pBotao).Visible = False
+                Toolbar1.Buttons.Item(i).Visible = False
 
             Case crEnumTBBotaoStatus.cr1BotaoHabilitado
-                Toolbar1.Buttons.Item(pBotao).Visible = True
-                Toolbar1.Buttons.Item(pBotao).Enabled = True
+                Toolbar1.Buttons.Item(i).Visible = True
+                Toolbar1.Buttons.Item(i).Enabled = True
 
             Case crEnumTBBotaoStatus.cr2BotaoDesabilitado
-                Toolbar1.Buttons.Item(pBotao).Visible = True
-                Toolbar1.Buttons.Item(pBotao).Enabled = False
+                Toolbar1.Buttons.Item(i).Visible = True
+                Toolbar1.Buttons.Item(i).Enabled = False
 
         End Select
 

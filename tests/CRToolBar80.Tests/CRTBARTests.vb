@@ -84,6 +84,18 @@ Public Class CRTBARTests
     End Sub
 
     <Fact>
+    Public Sub CR_SetBotao_e_CR_BotaoAtivo_alcancam_os_botoes_de_ordem()
+        Barra.CR_SetBotao(crEnumTBBotoes.cr8OrdCodigo, crEnumTBBotaoStatus.cr2BotaoDesabilitado)
+        Barra.CR_SetBotao(crEnumTBBotoes.cr9OrdNome, crEnumTBBotaoStatus.cr0BotaoInvisivel)
+        Assert.Equal("D-", Estado("ORDCOD", "ORDNOME"))
+        Assert.False(Barra.CR_BotaoAtivo(crEnumTBBotoes.cr8OrdCodigo))
+        Barra.CR_SetBotao(crEnumTBBotoes.cr8OrdCodigo, crEnumTBBotaoStatus.cr1BotaoHabilitado)
+        Barra.CR_SetBotao(crEnumTBBotoes.cr9OrdNome, crEnumTBBotaoStatus.cr2BotaoDesabilitado)
+        Assert.True(Barra.CR_BotaoAtivo(crEnumTBBotoes.cr8OrdCodigo))
+        Assert.False(Barra.CR_BotaoAtivo(crEnumTBBotoes.cr9OrdNome))
+    End Sub
+
+    <Fact>
     Public Sub CR_SetBarra_poe_os_nove_botoes_pelo_codigo_e_os_separadores_com_eles()
         Barra.CR_SetBarra("120112012")
         Assert.Equal("VVD-VVD-VD", Estado("SAI", "INCLUI", "EDITA", "EXCLUI", "SALVA", "CANCELA", "SELECT", "IMPRIME", "ORDCOD", "ORDNOME"))
