@@ -30,19 +30,13 @@ Public Class VB6UserControl
         End Using
     End Function
 
-    Public Property HeightTwips As Single
-        Get
-            Return Height * TwipsPerPixel(True)
-        End Get
+    Public WriteOnly Property HeightTwips As Single
         Set(ByVal value As Single)
             Height = CInt(value / TwipsPerPixel(True))
         End Set
     End Property
 
-    Public Property WidthTwips As Single
-        Get
-            Return Width * TwipsPerPixel(False)
-        End Get
+    Public WriteOnly Property WidthTwips As Single
         Set(ByVal value As Single)
             Width = CInt(value / TwipsPerPixel(False))
         End Set
