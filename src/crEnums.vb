@@ -1,5 +1,5 @@
 ' Item takes 1-based positions, and positions count the separators: SAI is 1, INCLUI 3,
-' IMPRIME 10; the sort buttons stand one further on (CR_ClicaBotao adds the one).
+' IMPRIME 10; the sort buttons stand one further on (the CR_ members that take a button add the one).
 Public Enum crEnumTBBotoes
     cr0Sai = 1
     cr1Inclui = 3
