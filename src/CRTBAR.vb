@@ -1,7 +1,6 @@
 Imports System.ComponentModel
 Imports System.Runtime.InteropServices
 Imports VBLibrary
-Imports VBLibrary.Events
 
 <ProgId("CRToolBar77.CRTBAR")> _
 <VB6ObjectAttribute("CRToolBar77.CRTBAR")> _
@@ -45,9 +44,7 @@ Partial Public Class CRTBAR
 	
 	
     Private Sub Toolbar1_ButtonClick(ByVal Button As VBLibrary.VB6Button) Handles Toolbar1.ButtonClick
-        ' The event is raised by its name as a string, so renaming Clicado needs this string
-        ' changed too.
-        VB6ButtonEventDispatcher.Raise(Me, "Clicado", Button)
+        RaiseEvent Clicado(Button)
     End Sub
 	
 	

@@ -1,7 +1,5 @@
 ' Stand-in for VBLibrary's helpers (the support library of a VB6-to-.NET migration tool, not
-' served by any registry): VB6's functions and the raising of a VB6 event by its name.
-Imports System.Reflection
-
+' served by any registry): VB6's functions.
 <AttributeUsage(AttributeTargets.Class)>
 Public Class VB6ObjectAttribute
     Inherits Attribute
@@ -32,15 +30,3 @@ Public Module VisualBasic6_Support
     Public Sub EnsureVB6LibraryInitialization()
     End Sub
 End Module
-
-Namespace Events
-    Public Module VB6ButtonEventDispatcher
-        ' Raises the Visual Basic event of that name on the sender, through the delegate that the
-        ' compiler keeps in the field named after it.
-        Public Sub Raise(ByVal sender As Object, ByVal eventName As String, ByVal button As VB6Button)
-            Dim field As FieldInfo = sender.GetType().GetField(eventName & "Event", BindingFlags.Instance Or BindingFlags.NonPublic)
-            Dim handler As VB6ButtonEventHandler = CType(field.GetValue(sender), VB6ButtonEventHandler)
-            If handler IsNot Nothing Then handler(button)
-        End Sub
-    End Module
-End Namespace
