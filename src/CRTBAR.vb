@@ -95,7 +95,7 @@ Partial Public Class CRTBAR
 
         ' The print separator follows the print button.
         If pBotao = crEnumTBBotoes.cr7Imprime Then
-            If pStatus = 0 Then
+            If pStatus = crEnumTBBotaoStatus.cr0BotaoInvisivel Then
                 Toolbar1.Buttons.Item("IMPSEP").Visible = False
             Else
                 Toolbar1.Buttons.Item("IMPSEP").Visible = True
@@ -105,7 +105,7 @@ Partial Public Class CRTBAR
         ' Either sort button drives the shared separator, so the latest call for either one
         ' decides its visibility.
         If (pBotao = crEnumTBBotoes.cr8OrdCodigo Or pBotao = crEnumTBBotoes.cr9OrdNome) Then
-            If pStatus = 0 Then
+            If pStatus = crEnumTBBotaoStatus.cr0BotaoInvisivel Then
                 Toolbar1.Buttons.Item("ORDSEP").Visible = False
             Else
                 Toolbar1.Buttons.Item("ORDSEP").Visible = True
@@ -152,14 +152,14 @@ Partial Public Class CRTBAR
         For x = 1 To 9
             j = CShort(Mid(auxOperacao, x, 1))
             Select Case j
-                Case 0
+                Case crEnumTBBotaoStatus.cr0BotaoInvisivel
                     Toolbar1.Buttons.Item(pBarra(x)).Visible = False
 
-                Case 1
+                Case crEnumTBBotaoStatus.cr1BotaoHabilitado
                     Toolbar1.Buttons.Item(pBarra(x)).Visible = True
                     Toolbar1.Buttons.Item(pBarra(x)).Enabled = True
 
-                Case 2
+                Case crEnumTBBotaoStatus.cr2BotaoDesabilitado
                     Toolbar1.Buttons.Item(pBarra(x)).Visible = True
                     Toolbar1.Buttons.Item(pBarra(x)).Enabled = False
 
