@@ -118,16 +118,14 @@ Partial Public Class CRTBAR
         Dim x As Short
         Dim j As Short
         Dim auxOperacao As String = ""
-        Dim auxOperacaoBarra As String = ""
         Dim pBarra(9) As String
-        auxOperacaoBarra = pOperacao
         ' Short codes are padded on the right with "0", so missing positions hide their buttons:
         ' "11" becomes "110000000", showing and enabling only INCLUI and EDITA. Characters past
         ' the ninth are ignored.
-        If VB6Methods.Len6(auxOperacaoBarra) < 9 Then
-            auxOperacao = auxOperacaoBarra & VB6Methods.String6(9 - VB6Methods.Len6(auxOperacaoBarra), "0")
+        If VB6Methods.Len6(pOperacao) < 9 Then
+            auxOperacao = pOperacao & VB6Methods.String6(9 - VB6Methods.Len6(pOperacao), "0")
         Else
-            auxOperacao = auxOperacaoBarra
+            auxOperacao = pOperacao
         End If
         Toolbar1.Buttons.Item("IMPSEP").Visible = True
         Toolbar1.Buttons.Item("ORDSEP").Visible = False
@@ -186,7 +184,6 @@ Partial Public Class CRTBAR
 
     Public Sub CR_MostraTitulo(ByVal pMostra As Boolean)
         On Error Resume Next
-        Dim c As Short
         Dim p As Short
         If pMostra Then
             Toolbar1.Buttons.Item("SAI").Caption = " &Sair"
@@ -201,8 +198,7 @@ Partial Public Class CRTBAR
             Toolbar1.Buttons.Item("ORDNOME").Caption = "&Nome"
         Else
             ' Hiding captions clears every item, but showing them restores only the named buttons.
-            c = Toolbar1.Buttons.Count()
-            For p = 1 To c
+            For p = 1 To Toolbar1.Buttons.Count()
                 Toolbar1.Buttons.Item(p).Caption = ""
             Next p
         End If
@@ -216,11 +212,9 @@ Partial Public Class CRTBAR
         HeightTwips = 585
         WidthTwips = 7605
         Me.mModeloNovo = True
-        Dim c As Short
         Dim p As Short
         ' The toolbar starts with icons only until CR_MostraTitulo(True) is called.
-        c = Toolbar1.Buttons.Count()
-        For p = 1 To c
+        For p = 1 To Toolbar1.Buttons.Count()
             Toolbar1.Buttons.Item(p).Caption = ""
         Next p
 
